@@ -1,0 +1,7 @@
+Public Class Program
+    <MTAThread>
+    Shared Sub Main(args As String())
+        ' The callback creates the App, and Start keeps running until the app exits.
+        Windows.UI.Xaml.Application.Start(Sub(p) Call New App())
+    End Sub
+End Class
