@@ -1,4 +1,7 @@
 Imports System.IO
+Imports System.Net
+Imports System.Net.Http
+Imports System.Net.Sockets
 Imports Bing.Maps
 Imports Bing_Maps_Sample
 Imports Windows.UI.Xaml
@@ -24,6 +27,27 @@ Public Class AppTests
         Return output.ToString()
     End Function
 
+    ''' <summary>The printed trees, one after each action, with web requests sent through a proxy on that port.</summary>
+    Private Shared Function Trees(proxyPort As Integer, ParamArray actions As String()) As String()
+        HttpClient.DefaultProxy = New WebProxy("http://127.0.0.1:" & proxyPort)
+        Return Run(actions).Split({vbLf & vbLf}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    ''' <summary>A free loopback port, where the geocoding replacement answers if serve is set.</summary>
+    Private Shared Function FreePort(Optional serve As Boolean = False) As Integer
+        Dim listener As New TcpListener(IPAddress.Loopback, 0)
+        listener.Start()
+        If serve Then Task.Run(Sub() GeocodingServer.Serve(listener)) Else listener.Stop()
+        Return DirectCast(listener.LocalEndpoint, IPEndPoint).Port
+    End Function
+
+    Private Shared Function MapAt(address As String, at As String, panel As String) As String
+        Return "      Map myMap Center=" & at & " ZoomLevel=14" & vbLf &
+            "        Image Image/pin.png Position=" & at & vbLf &
+            "        StackPanel" & panel & " Position=" & at & vbLf &
+            "          TextBlock Text=""【場所】=" & address & """"
+    End Function
+
     Private Shared Function Page() As MainPage
         Return DirectCast(DirectCast(Window.Current.Content, Frame).Content, MainPage)
     End Function
@@ -37,5 +61,22 @@ Public Class AppTests
         Dim key = XElement.Load(Path.Combine(AppContext.BaseDirectory, "MainPage.xaml")).
             Descendants("{using:Bing.Maps}Map").Single().Attribute("Credentials").Value
         Assert.Equal(key, DirectCast(Page().FindName("myMap"), Map).Credentials)
+    End Sub
+
+    <Fact>
+    Public Sub LookupsPinTheHiddenPanelAtThePlaceAndTapsShowAndHideIt()
+        Dim after = Trees(FreePort(serve:=True), "type addressTextBox 東京タワー", "click okButton",
+            "tap myMap/0", "tap myMap/1", "type addressTextBox 大阪城", "click okButton")
+        Assert.EndsWith(MapAt("東京タワー", "35.6586,139.7454", " Collapsed"), after(2))
+        Assert.EndsWith(MapAt("東京タワー", "35.6586,139.7454", ""), after(3))
+        Assert.EndsWith(MapAt("東京タワー", "35.6586,139.7454", " Collapsed"), after(4))
+        Assert.EndsWith(MapAt("大阪城", "34.6873,135.5262", " Collapsed"), after(6))
+    End Sub
+
+    <Fact>
+    Public Sub OkWithAnEmptyBoxSendsNoRequestAndLeavesTheMapEmpty()
+        ' Nothing listens at the proxy: a request would fail and end the app with it.
+        Dim after = Trees(FreePort(), "type addressTextBox", "click okButton")
+        Assert.EndsWith("      Map myMap Center=0,0 ZoomLevel=0", after(2))
     End Sub
 End Class
