@@ -6,6 +6,7 @@ Imports Bing.Maps
 Imports Bing_Maps_Sample
 Imports Windows.UI.Xaml
 Imports Windows.UI.Xaml.Controls
+Imports Windows.UI.Xaml.Markup
 Imports Xunit
 
 ''' <summary>
@@ -78,5 +79,21 @@ Public Class AppTests
         ' Nothing listens at the proxy: a request would fail and end the app with it.
         Dim after = Trees(FreePort(), "type addressTextBox", "click okButton")
         Assert.EndsWith("      Map myMap Center=0,0 ZoomLevel=0", after(2))
+    End Sub
+
+    <Fact>
+    Public Sub ProviderServesTheMapMembersByNameAndConvertsTheirValues()
+        Dim provider As IXamlMetadataProvider = New App()
+        Dim mapXamlType = provider.GetXamlType("Bing.Maps.Map")
+        Dim map = mapXamlType.ActivateInstance()
+        Dim kind = mapXamlType.GetMember("MapType")
+        kind.SetValue(map, MapType.Aerial)
+        Assert.Equal(Of Object)(MapType.Aerial, kind.GetValue(map))
+        Dim zoom = mapXamlType.GetMember("ZoomLevel")
+        zoom.SetValue(map, Convert.ChangeType("14.5", zoom.Type.UnderlyingType, Globalization.CultureInfo.InvariantCulture))
+        Assert.Equal(Of Object)(14.5, zoom.GetValue(map))
+        Assert.True(mapXamlType.GetMember("TargetZoomLevel").IsReadOnly)
+        Assert.Null(mapXamlType.GetMember("NoSuchMember"))
+        Assert.Null(provider.GetXamlType("Bing.Maps.NoSuchType"))
     End Sub
 End Class

@@ -145,7 +145,7 @@ Namespace Bing.Maps
     End Class
 
     Public Class LocationRect
-        Public Property Center As Location
+        Public Property Center As New Location
         Public Property Width As Double
         Public Property Height As Double
 
