@@ -102,13 +102,13 @@ Namespace Windows.UI.Xaml
         ''' XAML type information; the others are this stand-in's controls.
         ''' </summary>
         Private Shared Function Build(node As XElement) As Object
-            If Not node.Name.NamespaceName.StartsWith("using:") Then
-                Dim control = Activator.CreateInstance(GetType(Application).Assembly.GetType("Windows.UI.Xaml.Controls." & node.Name.LocalName))
-                Fill(control, Nothing, node)
-                Return control
+            Dim xamlType As IXamlType = Nothing, element As Object
+            If node.Name.NamespaceName.StartsWith("using:") Then
+                xamlType = DirectCast(Current, IXamlMetadataProvider).GetXamlType(node.Name.NamespaceName.Substring(6) & "." & node.Name.LocalName)
+                element = xamlType.ActivateInstance()
+            Else
+                element = Activator.CreateInstance(GetType(Application).Assembly.GetType("Windows.UI.Xaml.Controls." & node.Name.LocalName))
             End If
-            Dim xamlType = DirectCast(Current, IXamlMetadataProvider).GetXamlType(node.Name.NamespaceName.Substring(6) & "." & node.Name.LocalName)
-            Dim element = xamlType.ActivateInstance()
             Fill(element, xamlType, node)
             Return element
         End Function
