@@ -15,8 +15,8 @@ Public NotInheritable Class MainPage
     Implements Windows.UI.Xaml.Markup.IComponentConnector
 
     ''' <summary>
-    ''' Both hold the text of the service's lat and lng elements; CDbl converts them in
-    ''' DataShow.
+    ''' Both hold the text of the service's lat and lng elements; Val converts them in
+    ''' DataShow, with a dot as the decimal sign whatever the culture.
     ''' </summary>
     Dim myAddressLatitude As String
     Dim myAddressLongitude As String
@@ -53,8 +53,8 @@ Public NotInheritable Class MainPage
         End With
         'NEW『Image.png(256*256)のpin.pngを使う』
         Dim ptrImageLocation As New Location(
-               Latitude:=CDbl(myAddressLatitude),
-               Longitude:=CDbl(myAddressLongitude))
+               Latitude:=Val(myAddressLatitude),
+               Longitude:=Val(myAddressLongitude))
         MapLayer.SetPosition(ptrImage, ptrImageLocation)
         myMap.Children.Add(ptrImage)
         ' Centres on the pin at zoom level 14.
@@ -82,8 +82,8 @@ Public NotInheritable Class MainPage
         myPanel.Children.Add(myContent)
 
         'NEW
-        MapLayer.SetPosition(myPanel, New Bing.Maps.Location(Latitude:=CDbl(myAddressLatitude),
-                                               Longitude:=CDbl(myAddressLongitude)))
+        MapLayer.SetPosition(myPanel, New Bing.Maps.Location(Latitude:=Val(myAddressLatitude),
+                                               Longitude:=Val(myAddressLongitude)))
         ' Added after the pin, so it draws above it at the same spot.
         myMap.Children.Add(myPanel)
 
@@ -121,19 +121,28 @@ Public NotInheritable Class MainPage
         If addressTextBox.Text = String.Empty Then Return
 
         Dim sGetUrl = "http://www.geocoding.jp/api/?v=1.1&q={0}"
-        Dim sUrl As String = String.Format(sGetUrl, addressTextBox.Text)
+        Dim sUrl As String = String.Format(sGetUrl, Uri.EscapeDataString(addressTextBox.Text))
 
         Dim client As New System.Net.Http.HttpClient
-        ' Await resumes on the UI thread, so the map can be changed below. A non-success
-        ' status throws, and the map stays as it was.
-        Dim resultcode As String = Await client.GetStringAsync(New Uri(sUrl, UriKind.Absolute))
+        ' Await resumes on the UI thread, so the map can be changed below. A failed request, a
+        ' non-success status or a reply that is not XML leaves the map as it was.
+        Dim sXdoc As XElement
+        Try
+            Dim resultcode As String = Await client.GetStringAsync(New Uri(sUrl, UriKind.Absolute))
 
-        Dim sSource As String = resultcode
-        Dim sXdoc As XElement = XElement.Parse(sSource)
+            Dim sSource As String = resultcode
+            sXdoc = XElement.Parse(sSource)
+        Catch ex As Exception When TypeOf ex Is HttpRequestException OrElse TypeOf ex Is TaskCanceledException OrElse TypeOf ex Is Xml.XmlException
+            Return
+        Finally
+            client.Dispose()
+        End Try
 
         ' Value reads the first match, or Nothing if there is none.
         myAddressLatitude = sXdoc.Descendants("coordinate").Elements("lat").Value()
         myAddressLongitude = sXdoc.Descendants("coordinate").Elements("lng").Value()
+        ' No coordinate: the service found no such address, and the map stays as it was.
+        If myAddressLatitude Is Nothing OrElse myAddressLongitude Is Nothing Then Return
         '再度ロケーション・地図をクリア
 
         myMap.Children.Clear()

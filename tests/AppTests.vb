@@ -38,8 +38,9 @@ Public Class AppTests
     Private Shared Function FreePort(Optional serve As Boolean = False) As Integer
         Dim listener As New TcpListener(IPAddress.Loopback, 0)
         listener.Start()
+        Dim port = DirectCast(listener.LocalEndpoint, IPEndPoint).Port
         If serve Then Task.Run(Sub() GeocodingServer.Serve(listener)) Else listener.Stop()
-        Return DirectCast(listener.LocalEndpoint, IPEndPoint).Port
+        Return port
     End Function
 
     Private Shared Function MapAt(address As String, at As String, panel As String) As String
@@ -67,17 +68,25 @@ Public Class AppTests
     <Fact>
     Public Sub LookupsPinTheHiddenPanelAtThePlaceAndTapsShowAndHideIt()
         Dim after = Trees(FreePort(serve:=True), "type addressTextBox 東京タワー", "click okButton",
-            "tap myMap/0", "tap myMap/1", "type addressTextBox 大阪城", "click okButton")
+            "tap myMap/0", "tap myMap/1", "type addressTextBox 大阪城", "click okButton",
+            "type addressTextBox どこにもない場所", "click okButton")
         Assert.EndsWith(MapAt("東京タワー", "35.6586,139.7454", " Collapsed"), after(2))
         Assert.EndsWith(MapAt("東京タワー", "35.6586,139.7454", ""), after(3))
         Assert.EndsWith(MapAt("東京タワー", "35.6586,139.7454", " Collapsed"), after(4))
         Assert.EndsWith(MapAt("大阪城", "34.6873,135.5262", " Collapsed"), after(6))
+        Assert.EndsWith(MapAt("大阪城", "34.6873,135.5262", " Collapsed"), after(8))
+        ' Nothing listens at the proxy: the failed request leaves the map as it was.
+        Dim failed = Trees(FreePort(), "type addressTextBox 東京タワー", "click okButton")
+        Assert.EndsWith("      Map myMap Center=0,0 ZoomLevel=0", failed(2))
     End Sub
 
     <Fact>
     Public Sub OkWithAnEmptyBoxSendsNoRequestAndLeavesTheMapEmpty()
-        ' Nothing listens at the proxy: a request would fail and end the app with it.
-        Dim after = Trees(FreePort(), "type addressTextBox", "click okButton")
+        ' The proxy takes connections but never answers them: a request would be left waiting there.
+        Dim listener As New TcpListener(IPAddress.Loopback, 0)
+        listener.Start()
+        Dim after = Trees(DirectCast(listener.LocalEndpoint, IPEndPoint).Port, "type addressTextBox", "click okButton")
+        Assert.False(listener.Pending())
         Assert.EndsWith("      Map myMap Center=0,0 ZoomLevel=0", after(2))
     End Sub
 
