@@ -91,8 +91,6 @@ Public NotInheritable Class MainPage
         ' pile up.
         AddHandler ptrImage.Tapped, Sub() myPanel.Visibility = Windows.UI.Xaml.Visibility.Visible
         AddHandler myPanel.Tapped, Sub() myPanel.Visibility = Windows.UI.Xaml.Visibility.Collapsed
-
-        Return
     End Sub
 
     Public Sub InitializeComponent()
@@ -128,9 +126,8 @@ Public NotInheritable Class MainPage
         ' non-success status or a reply that is not XML leaves the map as it was.
         Dim sXdoc As XElement
         Try
-            Dim resultcode As String = Await client.GetStringAsync(New Uri(sUrl, UriKind.Absolute))
+            Dim sSource As String = Await client.GetStringAsync(New Uri(sUrl, UriKind.Absolute))
 
-            Dim sSource As String = resultcode
             sXdoc = XElement.Parse(sSource)
         Catch ex As Exception When TypeOf ex Is HttpRequestException OrElse TypeOf ex Is TaskCanceledException OrElse TypeOf ex Is Xml.XmlException
             Return
